@@ -8,51 +8,51 @@ Public Class frm_conf
 
         Select Case arg
             Case "cb3000_e1_r2_16fxo"
-
+                data = open_file("conf\r2\cb3000_e1_r2_16fxo.txt")
             Case "cb3000_e1_r2_30fxo"
-
+                data = open_file("conf\r2\cb3000_e1_r2_30fxo.txt")
             Case "cb3000_e1_r2_16fxs"
-
+                data = open_file("conf\r2\cb3000_e1_r2_16fxs.txt")
             Case "cb3000_e1_r2_30fxs"
-
+                data = open_file("conf\r2\cb3000_e1_r2_30fxs.txt")
             Case "cb3000_e1_r2_16fxo_16fxs"
-
+                data = open_file("conf\r2\cb3000_e1_r2_16fxo_16fxs.txt")
             Case "cb3000_e1_r2_4fxo_26fxs"
-
+                data = open_file("conf\r2\cb3000_e1_r2_4fxo_26fxs.txt")
             Case "cb3000_e1_r2_mfc5c_16fxo"
-
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxo.txt")
             Case "cb3000_e1_r2_mfc5c_30fxo"
-
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_30fxo.txt")
             Case "cb3000_e1_r2_mfc5c_16fxs"
-
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxs.txt")
             Case "cb3000_e1_r2_mfc5c_30fxs"
-
-            Case "cb3000_e1_r2_mfc5c_16fxo_26fxs"
-
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_30fxs.txt")
+            Case "cb3000_e1_r2_mfc5c_16fxo_16fxs"
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxo_16fxs.txt")
             Case "cb3000_e1_r2_mfc5c_4fxo_26fxs"
-
+                data = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_4fxo_26fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_16fxo"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_16fxo.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_32fxo"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_32fxo.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_64fxo"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_64fxo.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_16fxs"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_16fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_32fxs"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_32fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_64fxs"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_64fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_16fxo_16fxs"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_16fxo_16fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_32fxo_32fxs"
-
+                data = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_32fxo_32fxs.txt")
             Case "cb3000_tdmoe_fxo_fxs_conf_32fxo"
 
             Case "cb3000_tdmoe_fxo_fxs_conf_32fxs"
 
             Case "cb3000_tdmoe_e1_conf"
-
+                data = open_file("conf\tdmoe\tdmoe-e1\cb3000_tdmoe_conf_tdmoe-e1_r2.txt")
 
         End Select
         Return data
@@ -63,7 +63,7 @@ Public Class frm_conf
     ''' current directory, not necessarily the executable's folder.
     ''' </summary>
     Public Function open_file(ByVal data As String) As String
-        Dim arq As String = 0
+        Dim arq As String = txt_conf.Text
         Dim st As IO.StreamReader
         Try
             ' Every exception ends up in the Catch below, not only a missing file, such as a
@@ -72,8 +72,8 @@ Public Class frm_conf
             arq = st.ReadToEnd()
             st.Close()
         Catch ex As Exception
-            ' After the message, the initial value of arq is returned, so the caller's text box is
-            ' still overwritten.
+            ' After the message, the initial value of arq is returned: the text box's own text, so the
+            ' text box keeps what it had.
             MsgBox("Arquivo não existe")
         End Try
 
