@@ -4,33 +4,34 @@
 Public Class frm_conf_tests
     <Fact>
     Public Sub envia_conf_yes_hands_the_text_on_and_closes()
-        global_data = "anterior"
-        Dim frm As New frm_conf
-        frm.Show()
-        frm.txt_conf.Text = "linha 1" & vbCrLf & "linha 2"
-        Using boxes As New answerer(DialogResult.Yes)
-            frm.mnu_envia_conf.PerformClick()
-            Assert.Equal(0, boxes.left)
-        End Using
+        Dim frm As frm_conf = envia_conf("linha 1" & vbCrLf & "linha 2", DialogResult.Yes)
         Assert.Equal("linha 1" & vbCrLf & "linha 2", global_data)
         Assert.True(frm.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub envia_conf_no_keeps_the_form_and_global_data()
-        global_data = "anterior"
-        Dim frm As New frm_conf
-        frm.Show()
-        frm.txt_conf.Text = "em edição"
-        Using boxes As New answerer(DialogResult.No, DialogResult.OK)
-            frm.mnu_envia_conf.PerformClick()
-            Assert.Equal(0, boxes.left)
-        End Using
+        Dim frm As frm_conf = envia_conf("em edição", DialogResult.No, DialogResult.OK)
         Assert.Equal("anterior", global_data)
         Assert.True(frm.Visible)
         Assert.Equal("em edição", frm.txt_conf.Text)
         frm.Close()
     End Sub
+
+    ''' <summary>
+    ''' Types the text into a new frm_conf and clicks "Envia Conf", giving the answers to the boxes that open.
+    ''' </summary>
+    Private Shared Function envia_conf(ByVal text As String, ByVal ParamArray answers() As DialogResult) As frm_conf
+        global_data = "anterior"
+        Dim frm As New frm_conf
+        frm.Show()
+        frm.txt_conf.Text = text
+        Using boxes As New answerer(answers)
+            frm.mnu_envia_conf.PerformClick()
+            Assert.Equal(0, boxes.left)
+        End Using
+        Return frm
+    End Function
 
     <Fact>
     Public Sub retorna_closes_and_leaves_global_data()
