@@ -84,54 +84,54 @@ Public Class frm_conf
     ''' Each item loads a fixed file from the conf folder and replaces the whole text box, so any
     ''' unsent edits are lost.
     ''' </summary>
-    Private Sub FXOToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxo.Click
+    Private Sub mnu_r2_16fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxo.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_16fxo.txt")
     End Sub
 
-    Private Sub FXOToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_30fxo.Click
+    Private Sub mnu_r2_30fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_30fxo.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_30fxo.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxs.Click
+    Private Sub mnu_r2_16fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxs.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_16fxs.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_30fxs.Click
+    Private Sub mnu_r2_30fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_30fxs.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_30fxs.txt")
     End Sub
 
-    Private Sub FXO16FXSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxo_16fxs.Click
+    Private Sub mnu_r2_16fxo_16fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_16fxo_16fxs.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_16fxo_16fxs.txt")
     End Sub
 
-    Private Sub FXO26FXSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_4fxo_26fxs.Click
+    Private Sub mnu_r2_4fxo_26fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_4fxo_26fxs.Click
         txt_conf.Text = open_file("conf\r2\cb3000_e1_r2_4fxo_26fxs.txt")
     End Sub
 
     ''' <summary>
     ''' R2 MFC5c samples live in their own folder, conf\r2mfc5c, with "mfc5c" in every file name.
     ''' </summary>
-    Private Sub FXOToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxo.Click
+    Private Sub mnu_r2_mfc5c_16fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxo.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxo.txt")
     End Sub
 
-    Private Sub FXOToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_30fxo.Click
+    Private Sub mnu_r2_mfc5c_30fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_30fxo.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_30fxo.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxs.Click
+    Private Sub mnu_r2_mfc5c_16fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxs.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxs.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_30fxs.Click
+    Private Sub mnu_r2_mfc5c_30fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_30fxs.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_30fxs.txt")
     End Sub
 
-    Private Sub FXO16FXSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxo_16fxs.Click
+    Private Sub mnu_r2_mfc5c_16fxo_16fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_16fxo_16fxs.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_16fxo_16fxs.txt")
     End Sub
 
-    Private Sub FXO26FXSToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_4fxo_26fxs.Click
+    Private Sub mnu_r2_mfc5c_4fxo_26fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_r2_mfc5c_4fxo_26fxs.Click
         txt_conf.Text = open_file("conf\r2mfc5c\cb3000_e1_r2_mfc5c_4fxo_26fxs.txt")
     End Sub
 
@@ -139,19 +139,19 @@ Public Class frm_conf
     ''' TDMoE FXO/FXS samples are in tdmoe-fx, and the file names drop the "fxo_fxs" part that the
     ''' menu names carry.
     ''' </summary>
-    Private Sub FXOToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_32fxo.Click
+    Private Sub mnu_tdmoe_fxo_fxs_32fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_32fxo.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_32fxo.txt")
     End Sub
 
-    Private Sub FXOToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_64fxo.Click
+    Private Sub mnu_tdmoe_fxo_fxs_64fxo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_64fxo.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_64fxo.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_32fxs.Click
+    Private Sub mnu_tdmoe_fxo_fxs_32fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_32fxs.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_32fxs.txt")
     End Sub
 
-    Private Sub FXSToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_64fxs.Click
+    Private Sub mnu_tdmoe_fxo_fxs_64fxs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_64fxs.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-fx\cb3000_tdmoe_conf_64fxs.txt")
     End Sub
 
@@ -167,11 +167,11 @@ Public Class frm_conf
     ''' R2 and ISDN variants share one folder; the signalling type comes before the port count in
     ''' the file name.
     ''' </summary>
-    Private Sub mnu_tdmoe_fxo_fxs_e1_32fxo_e1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_e1_32fxo_e1_r2.Click
+    Private Sub mnu_tdmoe_fxo_fxs_e1_32fxo_e1_r2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_e1_32fxo_e1_r2.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-e1+fxo_fxs\cb3000_tdmoe_conf_e1_r2_32fxo.txt")
     End Sub
 
-    Private Sub mnu_tdmoe_fxo_fxs_e1_32fxs_e1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_e1_32fxs_e1_r2.Click
+    Private Sub mnu_tdmoe_fxo_fxs_e1_32fxs_e1_r2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_tdmoe_fxo_fxs_e1_32fxs_e1_r2.Click
         txt_conf.Text = open_file("conf\tdmoe\tdmoe-e1+fxo_fxs\cb3000_tdmoe_conf_e1_r2_32fxs.txt")
     End Sub
 
