@@ -62,13 +62,13 @@ Public Class frm_conf
     ''' Reads the whole file at the given path. A relative path resolves against the process's
     ''' current directory, not necessarily the executable's folder.
     ''' </summary>
-    Public Function open_file(ByVal data As String) As String
+    Public Function open_file(ByVal path As String) As String
         Dim arq As String = txt_conf.Text
         Dim st As IO.StreamReader
         Try
             ' Every exception ends up in the Catch below, not only a missing file, such as a
             ' locked file or a bad path.
-            st = New IO.StreamReader(data)
+            st = New IO.StreamReader(path)
             arq = st.ReadToEnd()
             st.Close()
         Catch ex As Exception
